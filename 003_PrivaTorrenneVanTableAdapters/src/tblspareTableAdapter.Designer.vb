@@ -1,0 +1,597 @@
+
+'''<summary>
+'''Represents the connection and commands used to retrieve and save data.
+'''</summary>
+<Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.ComponentModel.DataObjectAttribute(true),  _
+ Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+    ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+Public Class tblspareTableAdapter
+    Inherits Global.System.ComponentModel.Component
+    
+    Private WithEvents _adapter As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+    
+    Private _connection As Global.MySql.Data.MySqlClient.MySqlConnection
+    
+    Private _transaction As Global.MySql.Data.MySqlClient.MySqlTransaction
+    
+    Private _commandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand
+    
+    Private _clearBeforeFill As Boolean
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.ClearBeforeFill = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Friend ReadOnly Property Adapter() As Global.MySql.Data.MySqlClient.MySqlDataAdapter
+        Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter
+            End If
+            Return Me._adapter
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Connection() As Global.MySql.Data.MySqlClient.MySqlConnection
+        Get
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection
+            End If
+            Return Me._connection
+        End Get
+        Set
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                Me.Adapter.InsertCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                Me.Adapter.DeleteCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = value
+            End If
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                    CType(Me.CommandCollection(i),Global.MySql.Data.MySqlClient.MySqlCommand).Connection = value
+                End If
+                i = (i + 1)
+            Loop
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Transaction() As Global.MySql.Data.MySqlClient.MySqlTransaction
+        Get
+            Return Me._transaction
+        End Get
+        Set
+            Me._transaction = value
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                Me.CommandCollection(i).Transaction = Me._transaction
+                i = (i + 1)
+            Loop
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                Me.Adapter.DeleteCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                Me.Adapter.InsertCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                Me.Adapter.UpdateCommand.Transaction = Me._transaction
+            End If
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected ReadOnly Property CommandCollection() As Global.MySql.Data.MySqlClient.MySqlCommand()
+        Get
+            If (Me._commandCollection Is Nothing) Then
+                Me.InitCommandCollection
+            End If
+            Return Me._commandCollection
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Property ClearBeforeFill() As Boolean
+        Get
+            Return Me._clearBeforeFill
+        End Get
+        Set
+            Me._clearBeforeFill = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New Global.MySql.Data.MySqlClient.MySqlDataAdapter()
+        Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+        tableMapping.SourceTable = "Table"
+        tableMapping.DataSetTable = "tblspare"
+        tableMapping.ColumnMappings.Add("Product_id", "Product_id")
+        tableMapping.ColumnMappings.Add("Product_type", "Product_type")
+        tableMapping.ColumnMappings.Add("Product_name", "Product_name")
+        tableMapping.ColumnMappings.Add("Manufacturer", "Manufacturer")
+        tableMapping.ColumnMappings.Add("Price", "Price")
+        Me._adapter.TableMappings.Add(tableMapping)
+        Me._adapter.DeleteCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._adapter.DeleteCommand.Connection = Me.Connection
+        Me._adapter.DeleteCommand.CommandText = "DELETE FROM `tblspare` WHERE ((`Product_id` = @Original_Product_id) AND ((@IsNull"& _ 
+            "_Product_type = 1 AND `Product_type` IS NULL) OR (`Product_type` = @Original_Pr"& _ 
+            "oduct_type)) AND ((@IsNull_Product_name = 1 AND `Product_name` IS NULL) OR (`Pr"& _ 
+            "oduct_name` = @Original_Product_name)) AND ((@IsNull_Manufacturer = 1 AND `Manuf"& _ 
+            "acturer` IS NULL) OR (`Manufacturer` = @Original_Manufacturer)) AND ((@IsNull_Pr"& _ 
+            "ice = 1 AND `Price` IS NULL) OR (`Price` = @Original_Price)))"
+        Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+        Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Product_id"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Product_id"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Product_type"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Product_type"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Product_type"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_type"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Product_name"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Product_name"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Product_name"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_name"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Manufacturer"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Manufacturer"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Manufacturer"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Manufacturer"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Price"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Price"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Price"
+        param.DbType = Global.System.Data.DbType.Double
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Double
+        param.IsNullable = true
+        param.SourceColumn = "Price"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.DeleteCommand.Parameters.Add(param)
+        Me._adapter.InsertCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._adapter.InsertCommand.Connection = Me.Connection
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO `tblspare` (`Product_type`, `Product_name`, `Manufacturer`, `Price`) V"& _ 
+            "ALUES (@Product_type, @Product_name, @Manufacturer, @Price)"
+        Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Product_type"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_type"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Product_name"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_name"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Manufacturer"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Manufacturer"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Price"
+        param.DbType = Global.System.Data.DbType.Double
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Double
+        param.IsNullable = true
+        param.SourceColumn = "Price"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        Me._adapter.UpdateCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._adapter.UpdateCommand.Connection = Me.Connection
+        Me._adapter.UpdateCommand.CommandText = "UPDATE `tblspare` SET `Product_type` = @Product_type, `Product_name` = @Product_na"& _ 
+            "me, `Manufacturer` = @Manufacturer, `Price` = @Price WHERE ((`Product_id` = @Ori"& _ 
+            "ginal_Product_id) AND ((@IsNull_Product_type = 1 AND `Product_type` IS NULL) OR"& _ 
+            " (`Product_type` = @Original_Product_type)) AND ((@IsNull_Product_name = 1 AND `P"& _ 
+            "roduct_name` IS NULL) OR (`Product_name` = @Original_Product_name)) AND ((@IsNul"& _ 
+            "l_Manufacturer = 1 AND `Manufacturer` IS NULL) OR (`Manufacturer` = @Original_Ma"& _ 
+            "nufacturer)) AND ((@IsNull_Price = 1 AND `Price` IS NULL) OR (`Price` = @Origina"& _ 
+            "l_Price)))"
+        Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Product_type"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_type"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Product_name"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_name"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Manufacturer"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Manufacturer"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Price"
+        param.DbType = Global.System.Data.DbType.Double
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Double
+        param.IsNullable = true
+        param.SourceColumn = "Price"
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Product_id"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Product_id"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Product_type"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Product_type"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Product_type"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_type"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Product_name"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Product_name"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Product_name"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Product_name"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Manufacturer"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Manufacturer"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Manufacturer"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.VarChar
+        param.IsNullable = true
+        param.SourceColumn = "Manufacturer"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@IsNull_Price"
+        param.DbType = Global.System.Data.DbType.Int32
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
+        param.IsNullable = true
+        param.SourceColumn = "Price"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        param.SourceColumnNullMapping = true
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+        param = New Global.MySql.Data.MySqlClient.MySqlParameter()
+        param.ParameterName = "@Original_Price"
+        param.DbType = Global.System.Data.DbType.Double
+        param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Double
+        param.IsNullable = true
+        param.SourceColumn = "Price"
+        param.SourceVersion = Global.System.Data.DataRowVersion.Original
+        Me._adapter.UpdateCommand.Parameters.Add(param)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New Global.MySql.Data.MySqlClient.MySqlConnection()
+        Me._connection.ConnectionString = My.MySettings.Default.privatorConnectionString
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(0) {}
+        Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
+        Me._commandCollection(0).Connection = Me.Connection
+        Me._commandCollection(0).CommandText = "SELECT `Product_id`, `Product_type`, `Product_name`, `Manufacturer`, `Price` FROM"& _ 
+            " `tblspare`"
+        Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+    Public Overloads Overridable Function Fill(ByVal dataTable As renneVan.tblspareDataTable) As Integer
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        If (Me.ClearBeforeFill = true) Then
+            dataTable.Clear
+        End If
+        Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+        Return returnValue
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+    Public Overloads Overridable Function GetData() As renneVan.tblspareDataTable
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        Dim dataTable As renneVan.tblspareDataTable = New renneVan.tblspareDataTable()
+        Me.Adapter.Fill(dataTable)
+        Return dataTable
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataTable As renneVan.tblspareDataTable) As Integer
+        Return Me.Adapter.Update(dataTable)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataSet As renneVan) As Integer
+        Return Me.Adapter.Update(dataSet, "tblspare")
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+        Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+        Return Me.Adapter.Update(dataRows)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+    Public Overloads Overridable Function Delete(ByVal Original_Product_id As Integer, ByVal Original_Product_type As String, ByVal Original_Product_name As String, ByVal Original_Manufacturer As String, ByVal Original_Price As Global.System.Nullable(Of Double)) As Integer
+        Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_Product_id,Integer)
+        If (Original_Product_type Is Nothing) Then
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
+            Me.Adapter.DeleteCommand.Parameters(2).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
+            Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_Product_type,String)
+        End If
+        If (Original_Product_name Is Nothing) Then
+            Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
+            Me.Adapter.DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
+            Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_Product_name,String)
+        End If
+        If (Original_Manufacturer Is Nothing) Then
+            Me.Adapter.DeleteCommand.Parameters(5).Value = CType(1,Object)
+            Me.Adapter.DeleteCommand.Parameters(6).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.DeleteCommand.Parameters(5).Value = CType(0,Object)
+            Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_Manufacturer,String)
+        End If
+        If (Original_Price.HasValue = true) Then
+            Me.Adapter.DeleteCommand.Parameters(7).Value = CType(0,Object)
+            Me.Adapter.DeleteCommand.Parameters(8).Value = CType(Original_Price.Value,Double)
+        Else
+            Me.Adapter.DeleteCommand.Parameters(7).Value = CType(1,Object)
+            Me.Adapter.DeleteCommand.Parameters(8).Value = Global.System.DBNull.Value
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+        If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.DeleteCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.DeleteCommand.Connection.Close
+            End If
+        End Try
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+    Public Overloads Overridable Function Insert(ByVal Product_type As String, ByVal Product_name As String, ByVal Manufacturer As String, ByVal Price As Global.System.Nullable(Of Double)) As Integer
+        If (Product_type Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(Product_type,String)
+        End If
+        If (Product_name Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(1).Value = CType(Product_name,String)
+        End If
+        If (Manufacturer Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(Manufacturer,String)
+        End If
+        If (Price.HasValue = true) Then
+            Me.Adapter.InsertCommand.Parameters(3).Value = CType(Price.Value,Double)
+        Else
+            Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+        If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.InsertCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.InsertCommand.Connection.Close
+            End If
+        End Try
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+    Public Overloads Overridable Function Update(ByVal Product_type As String, ByVal Product_name As String, ByVal Manufacturer As String, ByVal Price As Global.System.Nullable(Of Double), ByVal Original_Product_id As Integer, ByVal Original_Product_type As String, ByVal Original_Product_name As String, ByVal Original_Manufacturer As String, ByVal Original_Price As Global.System.Nullable(Of Double)) As Integer
+        If (Product_type Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(0).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Product_type,String)
+        End If
+        If (Product_name Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Product_name,String)
+        End If
+        If (Manufacturer Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(2).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Manufacturer,String)
+        End If
+        If (Price.HasValue = true) Then
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Price.Value,Double)
+        Else
+            Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
+        End If
+        Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Original_Product_id,Integer)
+        If (Original_Product_type Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(1,Object)
+            Me.Adapter.UpdateCommand.Parameters(6).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(0,Object)
+            Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Original_Product_type,String)
+        End If
+        If (Original_Product_name Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(1,Object)
+            Me.Adapter.UpdateCommand.Parameters(8).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(0,Object)
+            Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Original_Product_name,String)
+        End If
+        If (Original_Manufacturer Is Nothing) Then
+            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(1,Object)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.UpdateCommand.Parameters(9).Value = CType(0,Object)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Original_Manufacturer,String)
+        End If
+        If (Original_Price.HasValue = true) Then
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(0,Object)
+            Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Original_Price.Value,Double)
+        Else
+            Me.Adapter.UpdateCommand.Parameters(11).Value = CType(1,Object)
+            Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+        If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.UpdateCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.UpdateCommand.Connection.Close
+            End If
+        End Try
+    End Function
+End Class
