@@ -44,12 +44,13 @@ Namespace Global.PrivaTor.braleRixTableAdapters
 
             RowsOf(table, "Motherboard", changed).Single()("Processor") = "i7"
             RowsOf(table, "Motherboard", deleted).Single().Delete()
-            table.Rows.Add(Nothing, added, "i9", "2TB", "32GB", "RTX", "Tower", 1999)
+            Dim addedRow = table.Rows.Add(Nothing, added, "i9", "2TB", "32GB", "RTX", "Tower", 1999)
             Assert.Equal(3, adapter.Update(table))
 
             Assert.Equal("i7", CStr(Package(changed)("Processor")))
             Assert.Empty(RowsOf(adapter.GetData(), "Motherboard", deleted))
             Assert.Equal(1999.0, Package(added)("Price"))
+            Assert.Equal(Package(added)("Package_id"), addedRow("Package_id"))
         End Sub
 
         <Fact>

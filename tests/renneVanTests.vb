@@ -25,12 +25,13 @@ Namespace Global.PrivaTor.renneVanTableAdapters
 
             RowsOf(table, "Product_name", changed).Single()("Price") = 55
             RowsOf(table, "Product_name", deleted).Single().Delete()
-            table.Rows.Add(Nothing, "Keyboard", added, "Cherry", 80)
+            Dim addedRow = table.Rows.Add(Nothing, "Keyboard", added, "Cherry", 80)
             Assert.Equal(3, adapter.Update(table))
 
             Assert.Equal(55.0, CDbl(Spare(changed)("Price")))
             Assert.Empty(RowsOf(adapter.GetData(), "Product_name", deleted))
             Assert.Equal("Cherry", CStr(Spare(added)("Manufacturer")))
+            Assert.Equal(Spare(added)("Product_id"), addedRow("Product_id"))
         End Sub
 
         <Fact>

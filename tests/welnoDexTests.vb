@@ -29,12 +29,13 @@ Namespace Global.PrivaTor.welnoDexTableAdapters
 
             RowsOf(table, "Motherboard", changed).Single()("RAM") = "16GB"
             RowsOf(table, "Motherboard", deleted).Single().Delete()
-            table.Rows.Add(Nothing, added, "i9", "2TB", "32GB", "RTX", "Tower")
+            Dim addedRow = table.Rows.Add(Nothing, added, "i9", "2TB", "32GB", "RTX", "Tower")
             Assert.Equal(3, adapter.Update(dataSet))
 
             Assert.Equal("16GB", CStr(Package(changed)("RAM")))
             Assert.Empty(RowsOf(adapter.GetData(), "Motherboard", deleted))
             Assert.Equal("RTX", CStr(Package(added)("Graphic_Card")))
+            Assert.Equal(Package(added)("Package_id"), addedRow("Package_id"))
         End Sub
 
         <Fact>

@@ -367,6 +367,13 @@ Public Class tblspareTableAdapter
         Me._adapter.UpdateCommand.Parameters.Add(param)
     End Sub
     
+    'A row that Update inserts takes the key the database gave it in place of its temporary one.
+    Private Sub _adapter_RowUpdated(ByVal sender As Object, ByVal e As Global.MySql.Data.MySqlClient.MySqlRowUpdatedEventArgs) Handles _adapter.RowUpdated
+        If ((e.Status = Global.System.Data.UpdateStatus.[Continue]) AndAlso (e.StatementType = Global.System.Data.StatementType.Insert)) Then
+            e.Row("Product_id") = CType(e.Command.LastInsertedId,Integer)
+        End If
+    End Sub
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub InitConnection()
