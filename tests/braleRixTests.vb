@@ -49,8 +49,9 @@ Namespace Global.PrivaTor.braleRixTableAdapters
 
             Assert.Equal("i7", CStr(Package(changed)("Processor")))
             Assert.Empty(RowsOf(adapter.GetData(), "Motherboard", deleted))
-            Assert.Equal(1999.0, Package(added)("Price"))
-            Assert.Equal(Package(added)("Package_id"), addedRow("Package_id"))
+            Dim saved = Package(added)
+            Assert.Equal(1999.0, saved("Price"))
+            Assert.Equal(saved("Package_id"), addedRow("Package_id"))
         End Sub
 
         <Fact>

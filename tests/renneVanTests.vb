@@ -30,8 +30,9 @@ Namespace Global.PrivaTor.renneVanTableAdapters
 
             Assert.Equal(55.0, CDbl(Spare(changed)("Price")))
             Assert.Empty(RowsOf(adapter.GetData(), "Product_name", deleted))
-            Assert.Equal("Cherry", CStr(Spare(added)("Manufacturer")))
-            Assert.Equal(Spare(added)("Product_id"), addedRow("Product_id"))
+            Dim saved = Spare(added)
+            Assert.Equal("Cherry", CStr(saved("Manufacturer")))
+            Assert.Equal(saved("Product_id"), addedRow("Product_id"))
         End Sub
 
         <Fact>

@@ -34,8 +34,9 @@ Namespace Global.PrivaTor.welnoDexTableAdapters
 
             Assert.Equal("16GB", CStr(Package(changed)("RAM")))
             Assert.Empty(RowsOf(adapter.GetData(), "Motherboard", deleted))
-            Assert.Equal("RTX", CStr(Package(added)("Graphic_Card")))
-            Assert.Equal(Package(added)("Package_id"), addedRow("Package_id"))
+            Dim saved = Package(added)
+            Assert.Equal("RTX", CStr(saved("Graphic_Card")))
+            Assert.Equal(saved("Package_id"), addedRow("Package_id"))
         End Sub
 
         <Fact>
